@@ -21,9 +21,9 @@ Partial Class guestInfoForm
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(guestInfoForm))
-        Me.CottagesDataSet = New Ch3_Cottages_MultiTier.CottagesDataSet
+        Me.CottagesDataSet = New Ch3_Cottages.CottagesDataSet
         Me.GuestsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.GuestsTableAdapter = New Ch3_Cottages_MultiTier.CottagesDataSetTableAdapters.GuestsTableAdapter
+        Me.GuestsTableAdapter = New Ch3_Cottages.CottagesDataSetTableAdapters.GuestsTableAdapter
         Me.GuestsBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton
         Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton
@@ -242,9 +242,9 @@ Partial Class guestInfoForm
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents CottagesDataSet As Ch3_Cottages_MultiTier.CottagesDataSet
+    Friend WithEvents CottagesDataSet As Ch3_Cottages.CottagesDataSet
     Friend WithEvents GuestsBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents GuestsTableAdapter As Ch3_Cottages_MultiTier.CottagesDataSetTableAdapters.GuestsTableAdapter
+    Friend WithEvents GuestsTableAdapter As Ch3_Cottages.CottagesDataSetTableAdapters.GuestsTableAdapter
     Friend WithEvents GuestsBindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel

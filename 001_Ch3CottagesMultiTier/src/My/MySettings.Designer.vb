@@ -47,12 +47,26 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Cottages.mdf;Integrate"& _ 
-            "d Security=True;Connect Timeout=30;User Instance=True")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/Cottages.db")>  _
         Public ReadOnly Property CottagesConnectionString() As String
             Get
                 Return CType(Me("CottagesConnectionString"),String)
             End Get
         End Property
     End Class
+End Namespace
+
+Namespace My
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.Ch3_Cottages_MultiTier.My.MySettings
+            Get
+                Return Global.Ch3_Cottages_MultiTier.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

@@ -45,8 +45,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\Cottages.mdf;Integrated S"& _ 
-            "ecurity=True;Connect Timeout=30;User Instance=True"),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/Cottages.db"),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)>  _
         Public ReadOnly Property CottagesConnectionString() As String
             Get

@@ -1,0 +1,23 @@
+Namespace CottagesDataSet2TableAdapters
+
+    '''<summary>
+    '''Typed table adapter of CottagesDataSet2: fills GetGuestData from the Guests table of Cottages.db.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")> _
+    Partial Public Class GetGuestDataTableAdapter
+        Inherits Global.System.ComponentModel.Component
+
+        Public Property ClearBeforeFill As Boolean = True
+
+        Public Overridable Function Fill(ByVal dataTable As CottagesDataSet2.GetGuestDataDataTable) As Integer
+            Using connection As New SqliteConnection(My.Settings.CottagesConnectionString)
+                Dim adapter As New SqliteDataAdapter("SELECT [Last Name], [First Name], State, Phone, email, " & _
+                    "[Last Name] || ', ' || [First Name] AS Name FROM Guests", connection)
+                If Me.ClearBeforeFill Then
+                    dataTable.Clear()
+                End If
+                Return adapter.Fill(dataTable)
+            End Using
+        End Function
+    End Class
+End Namespace
