@@ -21,6 +21,25 @@ Public Class Ch3CottagesMultiTierTests
     End Sub
 
     <Fact>
+    Public Sub GuestsLookupReportsGuestDataThatCannotBeLoaded()
+        Dim shownTitle As String = Nothing
+        Using closer As New Timer With {.Interval = 200}, form As New Ch3_Cottages_MultiTier.guestsForm
+            AddHandler closer.Tick, Sub()
+                                        Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(open) open IsNot form AndAlso open.Text = form.Text)
+                                        If box IsNot Nothing Then shownTitle = box.Text : box.Close()
+                                    End Sub
+            AppDomain.CurrentDomain.SetData("DataDirectory", "/no/such/folder")
+            Try
+                closer.Start()
+                form.Show()
+            Finally
+                AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
+            End Try
+        End Using
+        Assert.Equal("Guests Lookup", shownTitle)
+    End Sub
+
+    <Fact>
     Public Sub GuestInfoFormListsEveryGuestsRoom()
         Using form As New Ch3_Cottages_MultiTier.guestInfoForm
             form.Show()

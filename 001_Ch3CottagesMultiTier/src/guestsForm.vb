@@ -26,6 +26,7 @@ Public Class guestsForm
             Me.StateTextBox.DataBindings.Add("text", CottagesDatasetBinding, "State")
             Me.EmailTextBox.DataBindings.Add("text", CottagesDatasetBinding, "email")
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text)
         End Try
     End Sub
 End Class
