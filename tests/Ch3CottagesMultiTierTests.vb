@@ -1,4 +1,4 @@
-' Parts 001 and 003: the Guests Lookup, guestInfoForm and garbageForm screens and their data tier.
+' Ch3CottagesMultiTier: the Guests Lookup, guestInfoForm and garbageForm screens and their data tier.
 Public Class Ch3CottagesMultiTierTests
 
     Private Shared Function GridRows(ByVal grid As DataGridView) As String()

@@ -1,7 +1,7 @@
 ' The forms share Windows Forms state under Mono, so the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' Part 002: the Guests window and its table adapter, on the Cottages.db that ships with it.
+' Ch3Cottages: the Guests window and its table adapter, on the Cottages.db that ships with it.
 Public Class Ch3CottagesTests
 
     Friend Shared ReadOnly GuestNames As String() = {"Alvarez, Maria", "Brennan, Thomas", "Chen, Li", "Dubois, Claire", "Okafor, Daniel", "Svensson, Ingrid"}

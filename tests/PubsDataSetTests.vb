@@ -1,6 +1,6 @@
 Imports MIS4362_Ch3_DB_1
 
-' Part 004: the rules that PubsDataSet's employee table holds.
+' MIS4362Ch3DB1: the rules that PubsDataSet's employee table holds.
 Public Class PubsDataSetTests
 
     Private ReadOnly employees As PubsDataSet.employeeDataTable = New PubsDataSet().employee
